@@ -1,0 +1,444 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim str As New ListViewItem
+        str.Text = TextBox1.Text
+        str.SubItems.Add(TextBox2.Text)
+        str.SubItems.Add(TextBox3.Text)
+        str.SubItems.Add(TextBox4.Text)
+        ' The column order of name, E, N and height matches the save and load format.
+        ListView1.Items.Add(str)
+        str = Nothing
+
+    End Sub
+
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Try
+            ' FocusedItem is Nothing when no row has focus, so the exception is swallowed and the
+            ' boxes keep their text.
+            Dim indx As Integer = ListView1.FocusedItem.Index
+            TextBox1.Text = ListView1.Items.Item(indx).Text()
+            TextBox2.Text = ListView1.Items.Item(indx).SubItems(1).Text()
+            TextBox3.Text = ListView1.Items.Item(indx).SubItems(2).Text()
+            TextBox4.Text = ListView1.Items.Item(indx).SubItems(3).Text()
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Try
+            Dim indx As Integer = ListView1.FocusedItem.Index
+            TextBox5.Text = ListView1.Items.Item(indx).Text()
+            TextBox6.Text = ListView1.Items.Item(indx).SubItems(1).Text()
+            TextBox7.Text = ListView1.Items.Item(indx).SubItems(2).Text()
+            TextBox8.Text = ListView1.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Dim dE, dN As Double
+
+        ' Val reads up to the first non-numeric character, uses "." as the decimal point whatever
+        ' the culture, and gives 0 for an empty box.
+        dE = Val(TextBox6.Text) - Val(TextBox2.Text)
+        dN = Val(TextBox7.Text) - Val(TextBox3.Text)
+        TextBox9.Text = Math.Sqrt(dE ^ 2 + dN ^ 2)
+
+        ' Atan(dN / dE) is the angle from the east axis, and each branch shifts it into its
+        ' quadrant so results run from 0 to 400 grads. For example, dE = -3 and dN = 3 give -50 +
+        ' 200 = 150. If dE or dN is exactly zero, no branch matches and TextBox10 keeps its old
+        ' text.
+        If dE > 0 And dN > 0 Then
+            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200
+        ElseIf dE < 0 And dN > 0 Then
+            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE < 0 And dN < 0 Then
+            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE > 0 And dN < 0 Then
+            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 400
+        End If
+
+        ' A Single keeps only about seven significant digits of the height difference.
+        Dim dZ As Single
+        dZ = Val(TextBox8.Text) - Val(TextBox4.Text)
+        TextBox11.Text = CStr(dZ)
+    End Sub
+
+    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Try
+            Dim indx As Integer = ListView1.FocusedItem.Index
+            TextBox12.Text = ListView1.Items.Item(indx).Text()
+            TextBox13.Text = ListView1.Items.Item(indx).SubItems(1).Text()
+            TextBox14.Text = ListView1.Items.Item(indx).SubItems(2).Text()
+            TextBox15.Text = ListView1.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Try
+            Dim indx As Integer = ListView1.FocusedItem.Index
+            TextBox16.Text = ListView1.Items.Item(indx).Text()
+            TextBox17.Text = ListView1.Items.Item(indx).SubItems(1).Text()
+            TextBox18.Text = ListView1.Items.Item(indx).SubItems(2).Text()
+            TextBox19.Text = ListView1.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Try
+            Dim indx As Integer = ListView1.FocusedItem.Index
+            TextBox20.Text = ListView1.Items.Item(indx).Text()
+            TextBox21.Text = ListView1.Items.Item(indx).SubItems(1).Text()
+            TextBox22.Text = ListView1.Items.Item(indx).SubItems(2).Text()
+            TextBox23.Text = ListView1.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Dim pL1, pL2, dL, pL, pS1N As Double
+        Dim lpl1, lpl2, lpl As Double
+        Dim pN1pr, pE, pN As Double
+        Try
+            ' In VB an empty string compares equal to Nothing, so a blank zenith box takes the
+            ' distance as already horizontal.
+            If TextBox26.Text = Nothing Then
+                TextBox33.Text = TextBox24.Text
+                pL1 = CDbl(TextBox24.Text)
+            Else : pL1 = Val(TextBox24.Text) * Math.Sin(Val(TextBox26.Text) * Math.PI / 200)
+                TextBox33.Text = CStr(pL1)
+            End If
+        Catch ex As Exception
+        End Try
+        Try
+            If TextBox29.Text = Nothing Then
+                TextBox34.Text = TextBox27.Text
+                pL2 = CDbl(TextBox27.Text)
+            Else : pL2 = Val(TextBox27.Text) * Math.Sin(Val(TextBox29.Text) * Math.PI / 200)
+                TextBox34.Text = CStr(pL2)
+            End If
+        Catch ex As Exception
+        End Try
+        Try
+            If TextBox32.Text = Nothing Then
+                TextBox35.Text = TextBox30.Text
+                pL = CDbl(TextBox30.Text)
+            Else : pL = Val(TextBox30.Text) * Math.Sin(Val(TextBox32.Text) * Math.PI / 200)
+                TextBox35.Text = CStr(pL)
+            End If
+        Catch ex As Exception
+        End Try
+        Try
+            Dim dE, dN As Double
+            dE = CDbl(TextBox17.Text) - CDbl(TextBox13.Text)
+            dN = CDbl(TextBox18.Text) - CDbl(TextBox14.Text)
+            dL = Math.Sqrt(dE ^ 2 + dN ^ 2)
+            ' This is the same quadrant reduction as the distance-and-bearing button. When dE or
+            ' dN is zero, no branch runs and pS1N stays 0.
+            If dE > 0 And dN > 0 Then
+                pS1N = Math.Atan(dN / dE) / Math.PI * 200
+            ElseIf dE < 0 And dN > 0 Then
+                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
+            ElseIf dE < 0 And dN < 0 Then
+                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
+            ElseIf dE > 0 And dN < 0 Then
+                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 400
+            End If
+
+            ' The law of cosines on the triangle of the two known points and the new point gives
+            ' the angle at the first point, in grads. If the three lengths cannot form a triangle,
+            ' Acos returns NaN rather than throwing, and NaN reaches the coordinate boxes.
+            lpl1 = Math.Acos((dL ^ 2 + pL1 ^ 2 - pL2 ^ 2) / (2 * dL * pL1)) / Math.PI * 200
+            lpl2 = Math.Acos((dL ^ 2 + pL2 ^ 2 - pL1 ^ 2) / (2 * dL * pL2)) / Math.PI * 200
+
+            ' Adding this angle to the baseline bearing puts the new point on the counterclockwise
+            ' side of the line from the first to the second known point.
+            lpl = pS1N + lpl1
+            ' Cos gives the east offset and sin the north offset, because bearings here are
+            ' measured from the east axis, as in the quadrant tests above.
+            pE = Math.Cos(lpl * Math.PI / 200) * pL1 + CDbl(TextBox13.Text)
+            pN = Math.Sin(lpl * Math.PI / 200) * pL1 + CDbl(TextBox14.Text)
+        Catch ex As Exception
+        End Try
+        ' If a step above threw, pE and pN keep 0 and the new point is written as 0, 0.
+        TextBox2.Text = CStr(pE)
+        TextBox3.Text = CStr(pN)
+        Try
+            Dim pN1 As Double
+
+            ' de la centru in nord inainte 1
+            pN1 = Val(TextBox24.Text) * Math.Cos(Val(TextBox26.Text) * Math.PI / 200)
+            TextBox25.Text = CStr(pN1)
+            ' This is the height of the new point as seen from the first known point, whose height
+            ' is in TextBox15.
+            pN1pr = pN1 + Val(TextBox15.Text)
+        Catch ex As Exception
+        End Try
+        Try
+            Dim pN2, pN2pr As Double
+
+            ' de la centru in nord inainte 2
+            pN2 = Val(TextBox27.Text) * Math.Cos(Val(TextBox29.Text) * Math.PI / 200)
+            TextBox28.Text = CStr(pN2)
+            pN2pr = pN2 + Val(TextBox19.Text)
+            ' The new height is the mean of the heights carried from the two known points. If the
+            ' first block failed, pN1pr is still 0.
+            TextBox4.Text = CStr((pN1pr + pN2pr) / 2)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        System.Diagnostics.Process.Start("C:\Windows\system32\calc.exe")
+    End Sub
+
+    Private Sub PictureBox1_MouseEnter1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseEnter
+        PictureBox1.Width = 60
+        PictureBox1.Height = 60
+        ' Growing by 10 pixels and moving up and left keeps the image roughly centred. The leave
+        ' handler must restore the matching size and position.
+        PictureBox1.Location = New Point(1135, 34)
+
+    End Sub
+
+    Private Sub PictureBox1_MouseLeave1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave
+        PictureBox1.Width = 50
+        PictureBox1.Height = 50
+        PictureBox1.Location = New Point(1142, 38)
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim aFile As String = SaveFileDialog1.FileName
+        Dim vFile As String = ""
+        Dim lvwItem As ListViewItem
+        Try
+            For Each lvwItem In ListView1.Items
+                ' Each point takes one line with fields separated by single spaces, so a name or
+                ' value containing a space shifts the columns on reload.
+                vFile = vFile & lvwItem.Text & " " & lvwItem.SubItems(1).Text & " " & lvwItem.SubItems(2).Text & " " & lvwItem.SubItems(3).Text & vbCrLf
+            Next
+            ' Trim drops the trailing line break, because an empty last line would make the
+            ' space-separated loader fail on it.
+            vFile = vFile.Trim
+        Catch ex As Exception
+        End Try
+
+        Try
+            If My.Computer.FileSystem.FileExists(aFile) Then My.Computer.FileSystem.DeleteFile(aFile)
+            My.Computer.FileSystem.WriteAllText(aFile, (vFile), False)
+        Catch ex As Exception
+            MsgBox(("Error" & vbCrLf & ex.Message), MsgBoxStyle.Exclamation, "Error ")
+        End Try
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim FilePath As String = OpenFileDialog1.FileName
+        Try
+            Dim allines As String = My.Computer.FileSystem.ReadAllText(FilePath)
+            Dim TB As New TextBox
+            TB.Text = allines
+            Dim delimArr As String()
+            Dim items As ListViewItem
+            ' The TextBox is used only to split the text into lines. Loaded points are appended to
+            ' the existing list.
+            For Each line As String In TB.Lines
+                delimArr = line.Split(New Char() {" "c})
+                Dim item0 As String = delimArr(0)
+                Dim item1 As String = delimArr(1)
+                Dim item2 As String = delimArr(2)
+                ' A line with fewer than four fields throws here, and the outer Catch stops the
+                ' load while keeping the rows already added.
+                Dim item3 As String = delimArr(3)
+
+                items = New ListViewItem(item0)
+                items.SubItems.Add(item1)
+                items.SubItems.Add(item2)
+                items.SubItems.Add(item3)
+
+                ListView1.Items.AddRange(New ListViewItem() {items})
+            Next
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub StergeListaToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StergeListaToolStripMenuItem.Click
+        ListView1.Items.Clear()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub DeschideFisierToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeschideFisierToolStripMenuItem.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim FilePath As String = OpenFileDialog1.FileName
+        Try
+            Dim allines As String = My.Computer.FileSystem.ReadAllText(FilePath)
+            Dim TB As New TextBox
+            TB.Text = allines
+            ' Double quotes are stripped before splitting on commas, so a comma inside a quoted
+            ' field still splits it.
+            TB.Text = Replace(TB.Text, Chr(34), "")
+            Dim delimArr As String()
+            Dim items As ListViewItem
+
+            For Each line As String In TB.Lines
+                delimArr = line.Split(New Char() {","c})
+                Dim item0 As String = delimArr(0)
+                Dim item1 As String = delimArr(1)
+                Dim item2 As String = delimArr(2)
+                Dim item3 As String = delimArr(3)
+                Dim item4 As String = delimArr(4)
+                Dim item5 As String = delimArr(5)
+                ' Each row needs at least seven fields: the name, then the six columns the compute
+                ' button reads as indices 1 to 6.
+                Dim item6 As String = delimArr(6)
+
+                items = New ListViewItem(item0)
+                items.SubItems.Add(item1)
+                items.SubItems.Add(item2)
+                items.SubItems.Add(item3)
+                items.SubItems.Add(item4)
+                items.SubItems.Add(item5)
+                items.SubItems.Add(item6)
+
+                ListView2.Items.AddRange(New ListViewItem() {items})
+            Next
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim azP1, azP2, dP1P2, pNZ1, pLZ2, pNZ2 As Double
+        For i As Integer = 0 To ListView2.Items.Count - 1
+            ' Six subitems are appended on every run, and the results below are written to fixed
+            ' indices.
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems.Add(0)
+            ListView2.Items(i).SubItems(10).Text = ListView2.Items(i).SubItems(1).Text
+
+            ' CDbl throws on an empty or non-numeric cell, and the steps before the height block
+            ' sit outside the Try.
+            azP2 = CDbl(ListView2.Items(i).SubItems(3).Text)
+            azP1 = Val(TextBox46.Text)
+            ' Subtracting the orientation reading and wrapping keeps the result between 0 and 400
+            ' grads. For example, 50 with a reading of 350 gives 50 + 50 = 100. Equal values give
+            ' 400, which is the same direction as 0.
+            If azP2 > azP1 Then dP1P2 = azP2 - azP1 Else dP1P2 = azP2 + (400 - azP1)
+            ListView2.Items(i).SubItems(9).Text = dP1P2
+
+            ' The horizontal distance comes from the slope distance in column 5 and the zenith in
+            ' column 4.
+            ListView2.Items(i).SubItems(7).Text = CDbl(ListView2.Items(i).SubItems(5).Text) * Math.Sin(CDbl(ListView2.Items(i).SubItems(4).Text) * Math.PI / 200)
+
+            ' The station coordinates come from TextBox42 and TextBox43, which Button13 fills from
+            ' ListView3.
+            ListView2.Items(i).SubItems(11).Text = Math.Cos(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox42.Text)
+
+            ListView2.Items(i).SubItems(12).Text = Math.Sin(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox43.Text)
+            Try
+                pNZ2 = Val(TextBox49.Text) : pLZ2 = CDbl(ListView2.Items(i).SubItems(6).Text)
+                pNZ1 = CDbl(ListView2.Items(i).SubItems(5).Text) * Math.Cos(CDbl(ListView2.Items(i).SubItems(4).Text) * Math.PI / 200)
+                ' The height difference is the vertical component plus the instrument height from
+                ' TextBox49, minus the target height in column 6.
+                ListView2.Items(i).SubItems(8).Text = pNZ1 + pNZ2 - pLZ2
+
+                ListView2.Items(i).SubItems(13).Text = CDbl(ListView2.Items(i).SubItems(8).Text) + Val(TextBox44.Text)
+
+            Catch ex As Exception
+            End Try
+
+        Next
+    End Sub
+
+    Private Sub StergeListaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StergeListaToolStripMenuItem1.Click
+        ListView2.Items.Clear()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim str As New ListViewItem
+        ' The first column is left empty and the third is fixed to 1, matching the seven-column
+        ' layout of loaded rows. Azimuth, zenith, distance and target height go to columns 3 to 6.
+        str.SubItems.Add(TextBox36.Text) : str.SubItems.Add((1))
+        str.SubItems.Add(TextBox37.Text) : str.SubItems.Add(TextBox38.Text)
+        str.SubItems.Add(TextBox39.Text) : str.SubItems.Add(TextBox40.Text)
+        ListView2.Items.Add(str)
+        str = Nothing
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim item As ListViewItem
+        Try
+            For Each item In ListView2.SelectedItems()
+                item.Remove()
+            Next
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub CautaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CautaToolStripMenuItem.Click
+        For i As Integer = 0 To ListView1.Items.Count - 1
+            ListView1.Items(i).Checked = False
+            ' Every row is cleared first, so only rows whose name matches TextBox1 end up
+            ' selected.
+            ListView1.Items(i).Selected = False
+            If TextBox1.Text = ListView1.Items(i).Text Then
+                ListView1.CheckBoxes = True
+                ListView1.Items(i).Checked = True
+                ListView1.Items(i).Selected = True
+                ListView1.Items(i).EnsureVisible()
+            Else : ListView1.CheckBoxes = False
+            End If
+        Next
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Try
+            ' An empty box leaves its column unchanged. With nothing selected, SelectedItems(0)
+            ' throws and nothing changes.
+            If TextBox36.Text <> Nothing Then ListView2.SelectedItems(0).SubItems(1).Text = TextBox36.Text
+            If TextBox37.Text <> Nothing Then ListView2.SelectedItems(0).SubItems(3).Text = TextBox37.Text
+            If TextBox38.Text <> Nothing Then ListView2.SelectedItems(0).SubItems(4).Text = TextBox38.Text
+            If TextBox39.Text <> Nothing Then ListView2.SelectedItems(0).SubItems(5).Text = TextBox39.Text
+            If TextBox40.Text <> Nothing Then ListView2.SelectedItems(0).SubItems(6).Text = TextBox40.Text
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Try
+            Dim indx As Integer = ListView3.FocusedItem.Index
+            TextBox41.Text = ListView3.Items.Item(indx).Text()
+            TextBox42.Text = ListView3.Items.Item(indx).SubItems(1).Text()
+            TextBox43.Text = ListView3.Items.Item(indx).SubItems(2).Text()
+            TextBox44.Text = ListView3.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Friend WithEvents DeschideFisierCoordonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents StergeCoordonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
