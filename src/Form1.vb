@@ -216,13 +216,14 @@ Partial Public Class Form1
         PictureBox1.Location = New Point(1142, 38)
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub SaveToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SalveazaToolStripMenuItem.Click
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim list As ListView = If(sender Is SalveazaToolStripMenuItem, ListView3, ListView1)
         Dim aFile As String = SaveFileDialog1.FileName
         Dim vFile As String = ""
         Dim lvwItem As ListViewItem
         Try
-            For Each lvwItem In ListView1.Items
+            For Each lvwItem In list.Items
                 ' Each point takes one line with fields separated by single spaces, so a name or
                 ' value containing a space shifts the columns on reload.
                 vFile = vFile & lvwItem.Text & " " & lvwItem.SubItems(1).Text & " " & lvwItem.SubItems(2).Text & " " & lvwItem.SubItems(3).Text & vbCrLf
@@ -241,8 +242,9 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub OpenToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+    Private Sub OpenToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, DeschideFisierCoordonateToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim list As ListView = If(sender Is DeschideFisierCoordonateToolStripMenuItem, ListView3, ListView1)
         Dim FilePath As String = OpenFileDialog1.FileName
         Try
             Dim allines As String = My.Computer.FileSystem.ReadAllText(FilePath)
@@ -266,18 +268,18 @@ Partial Public Class Form1
                 items.SubItems.Add(item2)
                 items.SubItems.Add(item3)
 
-                ListView1.Items.AddRange(New ListViewItem() {items})
+                list.Items.AddRange(New ListViewItem() {items})
             Next
 
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub StergeListaToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StergeListaToolStripMenuItem.Click
-        ListView1.Items.Clear()
+    Private Sub StergeListaToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StergeListaToolStripMenuItem.Click, StergeCoordonateToolStripMenuItem.Click
+        If sender Is StergeCoordonateToolStripMenuItem Then ListView3.Items.Clear() Else ListView1.Items.Clear()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripMenuItem1.Click
         Me.Close()
     End Sub
 
@@ -432,6 +434,56 @@ Partial Public Class Form1
             TextBox43.Text = ListView3.Items.Item(indx).SubItems(2).Text()
             TextBox44.Text = ListView3.Items.Item(indx).SubItems(3).Text()
 
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Try
+            Dim indx As Integer = ListView3.FocusedItem.Index
+            TextBox55.Text = ListView3.Items.Item(indx).Text()
+            TextBox56.Text = ListView3.Items.Item(indx).SubItems(1).Text()
+            TextBox57.Text = ListView3.Items.Item(indx).SubItems(2).Text()
+            TextBox58.Text = ListView3.Items.Item(indx).SubItems(3).Text()
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Dim dE, dN, orientare, modul As Double
+
+        ' The bearing from the station to the orientation point, by the quadrant rule of the
+        ' stake-out button: the N(X) difference is the cosine side.
+        dE = Val(TextBox56.Text) - Val(TextBox42.Text)
+        dN = Val(TextBox57.Text) - Val(TextBox43.Text)
+        If dE >= 0 And dN >= 0 Then
+            orientare = Math.Atan(dN / dE) / Math.PI * 200
+        ElseIf dE < 0 And dN >= 0 Then
+            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE < 0 And dN < 0 Then
+            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE >= 0 And dN < 0 Then
+            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 400
+        End If
+        TextBox45.Text = orientare
+
+        ' Button2 subtracts this value from every Hz reading to get the target's bearing.
+        modul = Val(TextBox47.Text) - orientare
+        If modul < 0 Then modul = modul + 400
+        TextBox46.Text = modul
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Dim str As ListViewItem
+        Try
+            For Each row As ListViewItem In ListView2.Items
+                str = New ListViewItem(row.SubItems(10).Text)
+                str.SubItems.Add(row.SubItems(11).Text)
+                str.SubItems.Add(row.SubItems(12).Text)
+                str.SubItems.Add(row.SubItems(13).Text)
+                ListView3.Items.Add(str)
+            Next
         Catch ex As Exception
         End Try
     End Sub

@@ -55,4 +55,57 @@ Public Class RtTests
             AssertNumber(100, f.ListView2.Items(0).SubItems(9).Text)
         End Using
     End Sub
+
+    <Fact>
+    Sub CoordinatesAreSavedClearedAndReadBack()
+        Using f = OpenForm(1)
+            f.ListView3.Items.Add(New ListViewItem({"S", "1000", "2000", "100"}))
+            f.ListView3.Items.Add(New ListViewItem({"O", "1100", "2100", "100"}))
+            Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+            AnswerDialog(f.SaveFileDialog1, path, AddressOf f.SalveazaToolStripMenuItem.PerformClick)
+            Assert.Equal("S 1000 2000 100" & vbCrLf & "O 1100 2100 100", IO.File.ReadAllText(path))
+            f.StergeCoordonateToolStripMenuItem.PerformClick()
+            Assert.Empty(f.ListView3.Items)
+            AnswerDialog(f.OpenFileDialog1, path, AddressOf f.DeschideFisierCoordonateToolStripMenuItem.PerformClick)
+            Assert.Equal({"O", "1100", "2100", "100"}, Cells(f.ListView3.Items(1)))
+            Assert.Equal(2, f.ListView3.Items.Count)
+            Assert.Empty(f.ListView1.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ArrowsCopyTheFocusedPointToStationAndOrientationPoint()
+        Using f = OpenForm(1)
+            f.ListView3.Items.Add(New ListViewItem({"S", "1000", "2000", "100"}))
+            f.ListView3.Items.Add(New ListViewItem({"O", "1100", "2100", "90"}))
+            f.ListView3.Items(0).Focused = True
+            f.Button13.PerformClick()
+            f.ListView3.Items(1).Focused = True
+            f.Button14.PerformClick()
+            Assert.Equal({"S", "1000", "2000", "100", "O", "1100", "2100", "90"},
+                         {f.TextBox41.Text, f.TextBox42.Text, f.TextBox43.Text, f.TextBox44.Text, f.TextBox55.Text, f.TextBox56.Text, f.TextBox57.Text, f.TextBox58.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub OrientationGivesTheBearingAndTheModul()
+        Using f = OpenForm(1)
+            Fill(f.TextBox42, "1000", f.TextBox43, "2000", f.TextBox56, "1100", f.TextBox57, "2100", f.TextBox47, "120")
+            f.Button15.PerformClick()
+            AssertNumber(50, f.TextBox45.Text)
+            AssertNumber(70, f.TextBox46.Text)
+            f.TextBox47.Text = "20"
+            f.Button15.PerformClick()
+            AssertNumber(370, f.TextBox46.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ComputedPointsAreAddedToTheCoordinates()
+        Using f = OpenForm(1)
+            f.ListView2.Items.Add(New ListViewItem({"1", "T1", "1", "170", "100", "50", "1.5", "50", "0", "100", "T1", "1000", "2050", "100"}))
+            f.Button16.PerformClick()
+            Assert.Equal({"T1", "1000", "2050", "100"}, Cells(f.ListView3.Items.Cast(Of ListViewItem).Single()))
+        End Using
+    End Sub
 End Class

@@ -133,9 +133,11 @@ Public Class TrasareTests
     End Sub
 
     <Fact>
-    Sub ExitClosesTheProgram()
-        Dim f = OpenForm()
-        f.ExitToolStripMenuItem.PerformClick()
-        Assert.True(f.IsDisposed)
+    Sub ExitOnEitherTabClosesTheProgram()
+        For tab As Integer = 0 To 1
+            Dim f = OpenForm(tab)
+            If tab = 0 Then f.ExitToolStripMenuItem.PerformClick() Else f.ExitToolStripMenuItem1.PerformClick()
+            Assert.True(f.IsDisposed)
+        Next
     End Sub
 End Class
