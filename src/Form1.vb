@@ -50,15 +50,15 @@ Partial Public Class Form1
 
         ' Atan(dN / dE) is the angle from the east axis, and each branch shifts it into its
         ' quadrant so results run from 0 to 400 grads. For example, dE = -3 and dN = 3 give -50 +
-        ' 200 = 150. If dE or dN is exactly zero, no branch matches and TextBox10 keeps its old
-        ' text.
-        If dE > 0 And dN > 0 Then
+        ' 200 = 150. A zero difference falls into a branch too: dN / dE is then 0 or +-Infinity,
+        ' whose Atan is 0 or +-100 grads.
+        If dE >= 0 And dN >= 0 Then
             TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200
-        ElseIf dE < 0 And dN > 0 Then
+        ElseIf dE < 0 And dN >= 0 Then
             TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
         ElseIf dE < 0 And dN < 0 Then
             TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE > 0 And dN < 0 Then
+        ElseIf dE >= 0 And dN < 0 Then
             TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 400
         End If
 
@@ -142,15 +142,14 @@ Partial Public Class Form1
             dE = CDbl(TextBox17.Text) - CDbl(TextBox13.Text)
             dN = CDbl(TextBox18.Text) - CDbl(TextBox14.Text)
             dL = Math.Sqrt(dE ^ 2 + dN ^ 2)
-            ' This is the same quadrant reduction as the distance-and-bearing button. When dE or
-            ' dN is zero, no branch runs and pS1N stays 0.
-            If dE > 0 And dN > 0 Then
+            ' This is the same quadrant reduction as the distance-and-bearing button.
+            If dE >= 0 And dN >= 0 Then
                 pS1N = Math.Atan(dN / dE) / Math.PI * 200
-            ElseIf dE < 0 And dN > 0 Then
+            ElseIf dE < 0 And dN >= 0 Then
                 pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
             ElseIf dE < 0 And dN < 0 Then
                 pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
-            ElseIf dE > 0 And dN < 0 Then
+            ElseIf dE >= 0 And dN < 0 Then
                 pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 400
             End If
 
@@ -327,8 +326,9 @@ Partial Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim azP1, azP2, dP1P2, pNZ1, pLZ2, pNZ2 As Double
         For i As Integer = 0 To ListView2.Items.Count - 1
-            ' Six subitems are appended on every run, and the results below are written to fixed
-            ' indices.
+            ' Seven subitems (7 to 13) are appended on every run, and the results below are written
+            ' to fixed indices.
+            ListView2.Items(i).SubItems.Add(0)
             ListView2.Items(i).SubItems.Add(0)
             ListView2.Items(i).SubItems.Add(0)
             ListView2.Items(i).SubItems.Add(0)

@@ -43,6 +43,7 @@ Public Class RtTests
             Assert.Equal("T1", row(10))
             AssertNumber(1000, row(11))
             AssertNumber(2050, row(12))
+            AssertNumber(100, row(13))
         End Using
     End Sub
 

@@ -82,10 +82,11 @@ Public Class TrasareTests
     End Sub
 
     <Fact>
-    Sub BearingCoversEveryQuadrant()
+    Sub BearingCoversEveryQuadrantAndAxis()
         Using f = OpenForm()
             Fill(f.TextBox2, "1000", f.TextBox3, "1000")
-            For Each point In {({"900", "1100", "150"}), ({"900", "900", "250"}), ({"1100", "900", "350"})}
+            For Each point In {({"900", "1100", "150"}), ({"900", "900", "250"}), ({"1100", "900", "350"}),
+                               ({"1100", "1000", "0"}), ({"1000", "1100", "100"}), ({"900", "1000", "200"}), ({"1000", "900", "300"})}
                 Fill(f.TextBox6, point(0), f.TextBox7, point(1))
                 f.Button8.PerformClick()
                 AssertNumber(CDbl(point(2)), f.TextBox10.Text)
@@ -120,6 +121,17 @@ Public Class TrasareTests
             AssertNumber(1000, f.TextBox2.Text)
             AssertNumber(1100, f.TextBox3.Text)
             AssertNumber(100, f.TextBox4.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub LinearIntersectionOnABaselineAlongAnAxis()
+        Using f = OpenForm()
+            Fill(f.TextBox13, "1000", f.TextBox14, "1000", f.TextBox15, "100", f.TextBox17, "900", f.TextBox18, "1000", f.TextBox19, "100",
+                 f.TextBox24, "70.7107", f.TextBox26, "100", f.TextBox27, "70.7107", f.TextBox29, "100")
+            f.Button12.PerformClick()
+            AssertNumber(950, f.TextBox2.Text)
+            AssertNumber(950, f.TextBox3.Text)
         End Using
     End Sub
 
