@@ -145,6 +145,23 @@ Public Class TrasareTests
     End Sub
 
     <Fact>
+    Sub CalculatorPictureGrowsOnHoverAndStartsTheCalculator()
+        Using f = OpenForm()
+            Dim raise = Sub(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.PictureBox1, {EventArgs.Empty})
+            raise("OnMouseEnter")
+            Assert.Equal(New Drawing.Size(60, 60), f.PictureBox1.Size)
+            raise("OnMouseLeave")
+            Assert.Equal(New Drawing.Size(50, 50), f.PictureBox1.Size)
+            Dim calculators = Function() Process.GetProcesses().Where(Function(p) p.ProcessName.Contains("calc")).Select(Function(p) p.Id).ToArray()
+            Dim before = calculators()
+            raise("OnClick")
+            Threading.Thread.Sleep(1000)
+            Dim started = calculators().Except(before).Single()
+            Process.GetProcessById(started).Kill()
+        End Using
+    End Sub
+
+    <Fact>
     Sub ExitOnEitherTabClosesTheProgram()
         For tab As Integer = 0 To 1
             Dim f = OpenForm(tab)
