@@ -398,6 +398,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CautaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CautaToolStripMenuItem.Click
+        ' The check boxes show only when some row's name matches.
+        ListView1.CheckBoxes = False
         For i As Integer = 0 To ListView1.Items.Count - 1
             ListView1.Items(i).Checked = False
             ' Every row is cleared first, so only rows whose name matches TextBox1 end up
@@ -408,7 +410,6 @@ Partial Public Class Form1
                 ListView1.Items(i).Checked = True
                 ListView1.Items(i).Selected = True
                 ListView1.Items(i).EnsureVisible()
-            Else : ListView1.CheckBoxes = False
             End If
         Next
     End Sub

@@ -60,6 +60,10 @@ Public Class TrasareTests
             f.CautaToolStripMenuItem.PerformClick()
             Assert.Equal({False, True, False}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Selected))
             Assert.Equal({False, True, False}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Checked))
+            Assert.True(f.ListView1.CheckBoxes)
+            f.TextBox1.Text = "Q"
+            f.CautaToolStripMenuItem.PerformClick()
+            Assert.False(f.ListView1.CheckBoxes)
         End Using
     End Sub
 
