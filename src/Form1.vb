@@ -47,26 +47,29 @@ Partial Public Class Form1
         dE = Val(TextBox6.Text) - Val(TextBox2.Text)
         dN = Val(TextBox7.Text) - Val(TextBox3.Text)
         TextBox9.Text = Math.Sqrt(dE ^ 2 + dN ^ 2)
-
-        ' Atan(dN / dE) is the angle from the east axis, and each branch shifts it into its
-        ' quadrant so results run from 0 to 400 grads. For example, dE = -3 and dN = 3 give -50 +
-        ' 200 = 150. A zero difference falls into a branch too: dN / dE is then 0 or +-Infinity,
-        ' whose Atan is 0 or +-100 grads.
-        If dE >= 0 And dN >= 0 Then
-            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200
-        ElseIf dE < 0 And dN >= 0 Then
-            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE < 0 And dN < 0 Then
-            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE >= 0 And dN < 0 Then
-            TextBox10.Text = Math.Atan(dN / dE) / Math.PI * 200 + 400
-        End If
+        TextBox10.Text = Bearing(dE, dN)
 
         ' A Single keeps only about seven significant digits of the height difference.
         Dim dZ As Single
         dZ = Val(TextBox8.Text) - Val(TextBox4.Text)
         TextBox11.Text = CStr(dZ)
     End Sub
+
+    Private Function Bearing(ByVal dE As Double, ByVal dN As Double) As Double
+        ' Atan(dN / dE) is the angle from the east axis, and each branch shifts it into its
+        ' quadrant so results run from 0 to 400 grads. For example, dE = -3 and dN = 3 give -50 +
+        ' 200 = 150. A zero difference falls into a branch too: dN / dE is then 0 or +-Infinity,
+        ' whose Atan is 0 or +-100 grads.
+        If dE >= 0 And dN >= 0 Then
+            Bearing = Math.Atan(dN / dE) / Math.PI * 200
+        ElseIf dE < 0 And dN >= 0 Then
+            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE < 0 And dN < 0 Then
+            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 200
+        ElseIf dE >= 0 And dN < 0 Then
+            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 400
+        End If
+    End Function
 
     Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Try
@@ -142,16 +145,7 @@ Partial Public Class Form1
             dE = CDbl(TextBox17.Text) - CDbl(TextBox13.Text)
             dN = CDbl(TextBox18.Text) - CDbl(TextBox14.Text)
             dL = Math.Sqrt(dE ^ 2 + dN ^ 2)
-            ' This is the same quadrant reduction as the distance-and-bearing button.
-            If dE >= 0 And dN >= 0 Then
-                pS1N = Math.Atan(dN / dE) / Math.PI * 200
-            ElseIf dE < 0 And dN >= 0 Then
-                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
-            ElseIf dE < 0 And dN < 0 Then
-                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 200
-            ElseIf dE >= 0 And dN < 0 Then
-                pS1N = Math.Atan(dN / dE) / Math.PI * 200 + 400
-            End If
+            pS1N = Bearing(dE, dN)
 
             ' The law of cosines on the triangle of the two known points and the new point gives
             ' the angle at the first point, in grads. If the three lengths cannot form a triangle,
@@ -454,19 +448,11 @@ Partial Public Class Form1
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim dE, dN, orientare, modul As Double
 
-        ' The bearing from the station to the orientation point, by the quadrant rule of the
-        ' stake-out button: the N(X) difference is the cosine side.
+        ' The bearing from the station to the orientation point, as the stake-out button takes
+        ' it: the N(X) difference is the cosine side.
         dE = Val(TextBox56.Text) - Val(TextBox42.Text)
         dN = Val(TextBox57.Text) - Val(TextBox43.Text)
-        If dE >= 0 And dN >= 0 Then
-            orientare = Math.Atan(dN / dE) / Math.PI * 200
-        ElseIf dE < 0 And dN >= 0 Then
-            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE < 0 And dN < 0 Then
-            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE >= 0 And dN < 0 Then
-            orientare = Math.Atan(dN / dE) / Math.PI * 200 + 400
-        End If
+        orientare = Bearing(dE, dN)
         TextBox45.Text = orientare
 
         ' Button2 subtracts this value from every Hz reading to get the target's bearing.
