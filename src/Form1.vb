@@ -116,7 +116,7 @@ Partial Public Class Form1
             ' distance as already horizontal.
             If TextBox26.Text = Nothing Then
                 TextBox33.Text = TextBox24.Text
-                pL1 = CDbl(TextBox24.Text)
+                pL1 = Double.Parse(TextBox24.Text, CultureInfo.InvariantCulture)
             Else : pL1 = Val(TextBox24.Text) * Math.Sin(Val(TextBox26.Text) * Math.PI / 200)
                 TextBox33.Text = CStr(pL1)
             End If
@@ -125,7 +125,7 @@ Partial Public Class Form1
         Try
             If TextBox29.Text = Nothing Then
                 TextBox34.Text = TextBox27.Text
-                pL2 = CDbl(TextBox27.Text)
+                pL2 = Double.Parse(TextBox27.Text, CultureInfo.InvariantCulture)
             Else : pL2 = Val(TextBox27.Text) * Math.Sin(Val(TextBox29.Text) * Math.PI / 200)
                 TextBox34.Text = CStr(pL2)
             End If
@@ -134,7 +134,7 @@ Partial Public Class Form1
         Try
             If TextBox32.Text = Nothing Then
                 TextBox35.Text = TextBox30.Text
-                pL = CDbl(TextBox30.Text)
+                pL = Double.Parse(TextBox30.Text, CultureInfo.InvariantCulture)
             Else : pL = Val(TextBox30.Text) * Math.Sin(Val(TextBox32.Text) * Math.PI / 200)
                 TextBox35.Text = CStr(pL)
             End If
@@ -142,8 +142,8 @@ Partial Public Class Form1
         End Try
         Try
             Dim dE, dN As Double
-            dE = CDbl(TextBox17.Text) - CDbl(TextBox13.Text)
-            dN = CDbl(TextBox18.Text) - CDbl(TextBox14.Text)
+            dE = Double.Parse(TextBox17.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
+            dN = Double.Parse(TextBox18.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
             dL = Math.Sqrt(dE ^ 2 + dN ^ 2)
             pS1N = Bearing(dE, dN)
 
@@ -158,13 +158,14 @@ Partial Public Class Form1
             lpl = pS1N + lpl1
             ' Cos gives the east offset and sin the north offset, because bearings here are
             ' measured from the east axis, as in the quadrant tests above.
-            pE = Math.Cos(lpl * Math.PI / 200) * pL1 + CDbl(TextBox13.Text)
-            pN = Math.Sin(lpl * Math.PI / 200) * pL1 + CDbl(TextBox14.Text)
+            pE = Math.Cos(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
+            pN = Math.Sin(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
+            ' Written with "." as Val reads them back, whatever the culture.
+            TextBox2.Text = pE.ToString(CultureInfo.InvariantCulture)
+            TextBox3.Text = pN.ToString(CultureInfo.InvariantCulture)
         Catch ex As Exception
+            MsgBox(("Error" & vbCrLf & ex.Message), MsgBoxStyle.Exclamation, "Error ")
         End Try
-        ' If a step above threw, pE and pN keep 0 and the new point is written as 0, 0.
-        TextBox2.Text = CStr(pE)
-        TextBox3.Text = CStr(pN)
         Try
             Dim pN1 As Double
 
@@ -185,7 +186,7 @@ Partial Public Class Form1
             pN2pr = pN2 + Val(TextBox19.Text)
             ' The new height is the mean of the heights carried from the two known points. If the
             ' first block failed, pN1pr is still 0.
-            TextBox4.Text = CStr((pN1pr + pN2pr) / 2)
+            TextBox4.Text = ((pN1pr + pN2pr) / 2).ToString(CultureInfo.InvariantCulture)
         Catch ex As Exception
         End Try
     End Sub
@@ -320,44 +321,46 @@ Partial Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim azP1, azP2, dP1P2, pNZ1, pLZ2, pNZ2 As Double
         For i As Integer = 0 To ListView2.Items.Count - 1
-            ' Seven subitems (7 to 13) are appended on every run, and the results below are written
-            ' to fixed indices.
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
-            ListView2.Items(i).SubItems.Add(0)
+            ' Seven subitems (7 to 13) are appended on the first run, and the results below are
+            ' written to these fixed indices.
+            If ListView2.Items(i).SubItems.Count < 14 Then
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+                ListView2.Items(i).SubItems.Add(0)
+            End If
             ListView2.Items(i).SubItems(10).Text = ListView2.Items(i).SubItems(1).Text
 
-            ' CDbl throws on an empty or non-numeric cell, and the steps before the height block
-            ' sit outside the Try.
-            azP2 = CDbl(ListView2.Items(i).SubItems(3).Text)
-            azP1 = Val(TextBox46.Text)
-            ' Subtracting the orientation reading and wrapping keeps the result between 0 and 400
-            ' grads. For example, 50 with a reading of 350 gives 50 + 50 = 100. Equal values give
-            ' 400, which is the same direction as 0.
-            If azP2 > azP1 Then dP1P2 = azP2 - azP1 Else dP1P2 = azP2 + (400 - azP1)
-            ListView2.Items(i).SubItems(9).Text = dP1P2
-
-            ' The horizontal distance comes from the slope distance in column 5 and the zenith in
-            ' column 4.
-            ListView2.Items(i).SubItems(7).Text = CDbl(ListView2.Items(i).SubItems(5).Text) * Math.Sin(CDbl(ListView2.Items(i).SubItems(4).Text) * Math.PI / 200)
-
-            ' The station coordinates come from TextBox42 and TextBox43, which Button13 fills from
-            ' ListView3.
-            ListView2.Items(i).SubItems(11).Text = Math.Cos(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox42.Text)
-
-            ListView2.Items(i).SubItems(12).Text = Math.Sin(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox43.Text)
+            ' Double.Parse throws on an empty or non-numeric cell, and the Catch below skips just
+            ' that row. The measured cells are read with ".", as the file has them.
             Try
-                pNZ2 = Val(TextBox49.Text) : pLZ2 = CDbl(ListView2.Items(i).SubItems(6).Text)
-                pNZ1 = CDbl(ListView2.Items(i).SubItems(5).Text) * Math.Cos(CDbl(ListView2.Items(i).SubItems(4).Text) * Math.PI / 200)
+                azP2 = Double.Parse(ListView2.Items(i).SubItems(3).Text, CultureInfo.InvariantCulture)
+                azP1 = Val(TextBox46.Text)
+                ' Subtracting the orientation reading and wrapping keeps the result between 0 and 400
+                ' grads. For example, 50 with a reading of 350 gives 50 + 50 = 100. Equal values give
+                ' 400, which is the same direction as 0.
+                If azP2 > azP1 Then dP1P2 = azP2 - azP1 Else dP1P2 = azP2 + (400 - azP1)
+                ListView2.Items(i).SubItems(9).Text = dP1P2
+
+                ' The horizontal distance comes from the slope distance in column 5 and the zenith in
+                ' column 4.
+                ListView2.Items(i).SubItems(7).Text = Double.Parse(ListView2.Items(i).SubItems(5).Text, CultureInfo.InvariantCulture) * Math.Sin(Double.Parse(ListView2.Items(i).SubItems(4).Text, CultureInfo.InvariantCulture) * Math.PI / 200)
+
+                ' The station coordinates come from TextBox42 and TextBox43, which Button13 fills from
+                ' ListView3. The point is written with "." because it goes back there.
+                ListView2.Items(i).SubItems(11).Text = (Math.Cos(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox42.Text)).ToString(CultureInfo.InvariantCulture)
+
+                ListView2.Items(i).SubItems(12).Text = (Math.Sin(CDbl(ListView2.Items(i).SubItems(9).Text) * Math.PI / 200) * CDbl(ListView2.Items(i).SubItems(7).Text) + Val(TextBox43.Text)).ToString(CultureInfo.InvariantCulture)
+                pNZ2 = Val(TextBox49.Text) : pLZ2 = Double.Parse(ListView2.Items(i).SubItems(6).Text, CultureInfo.InvariantCulture)
+                pNZ1 = Double.Parse(ListView2.Items(i).SubItems(5).Text, CultureInfo.InvariantCulture) * Math.Cos(Double.Parse(ListView2.Items(i).SubItems(4).Text, CultureInfo.InvariantCulture) * Math.PI / 200)
                 ' The height difference is the vertical component plus the instrument height from
                 ' TextBox49, minus the target height in column 6.
                 ListView2.Items(i).SubItems(8).Text = pNZ1 + pNZ2 - pLZ2
 
-                ListView2.Items(i).SubItems(13).Text = CDbl(ListView2.Items(i).SubItems(8).Text) + Val(TextBox44.Text)
+                ListView2.Items(i).SubItems(13).Text = (CDbl(ListView2.Items(i).SubItems(8).Text) + Val(TextBox44.Text)).ToString(CultureInfo.InvariantCulture)
 
             Catch ex As Exception
             End Try
@@ -458,7 +461,7 @@ Partial Public Class Form1
         ' Button2 subtracts this value from every Hz reading to get the target's bearing.
         modul = Val(TextBox47.Text) - orientare
         If modul < 0 Then modul = modul + 400
-        TextBox46.Text = modul
+        TextBox46.Text = modul.ToString(CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click

@@ -12,11 +12,19 @@ Module FormDriver
     ' Runs click while a file dialog opens, and accepts the dialog with fileName.
     Sub AnswerDialog(dialog As FileDialog, fileName As String, click As Action)
         dialog.FileName = fileName
+        AcceptModal(click)
+    End Sub
+
+    ' Runs click, accepts the modal form (a dialog or message box) that it opens, and tells
+    ' whether one opened.
+    Function AcceptModal(click As Action) As Boolean
+        Dim accepted As Boolean
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.Modal AndAlso open.AcceptButton IsNot Nothing Then
                                            timer.Stop()
+                                           accepted = True
                                            open.AcceptButton.PerformClick()
                                            Exit For
                                        End If
@@ -25,6 +33,18 @@ Module FormDriver
         timer.Start()
         click()
         timer.Dispose()
+        Return accepted
+    End Function
+
+    ' Runs body with the thread's culture set to name, as on a machine in that country.
+    Sub InCulture(name As String, body As Action)
+        Dim thread = Threading.Thread.CurrentThread, culture = thread.CurrentCulture
+        thread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            body()
+        Finally
+            thread.CurrentCulture = culture
+        End Try
     End Sub
 
     Sub Fill(ParamArray boxesAndTexts() As Object)

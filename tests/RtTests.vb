@@ -58,6 +58,34 @@ Public Class RtTests
     End Sub
 
     <Fact>
+    Sub CalculateSkipsARowWithABlankCellAndAddsNoCellsOnARerun()
+        Using f = OpenForm(1)
+            Fill(f.TextBox36, "T1", f.TextBox37, "", f.TextBox38, "100", f.TextBox39, "50", f.TextBox40, "1.5")
+            f.Button3.PerformClick()
+            f.ListView2.Items.Add(New ListViewItem({"2", "T2", "1", "170", "100", "50", "1.5"}))
+            f.Button2.PerformClick()
+            f.Button2.PerformClick()
+            AssertNumber(50, f.ListView2.Items(1).SubItems(7).Text)
+            Assert.Equal({14, 14}, f.ListView2.Items.Cast(Of ListViewItem).Select(Function(row) row.SubItems.Count))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub DecimalCommaCultureReadsTheMeasurementsAndWritesPointsWithDots()
+        InCulture("ro-RO", Sub()
+                               Using f = OpenForm(1)
+                                   Fill(f.TextBox42, "1000", f.TextBox43, "2000", f.TextBox44, "100", f.TextBox56, "1000", f.TextBox57, "2100", f.TextBox47, "170.5", f.TextBox49, "1.6")
+                                   f.Button15.PerformClick()
+                                   f.ListView2.Items.Add(New ListViewItem({"1", "T1", "1", "170.5", "100", "50.5", "1.5"}))
+                                   f.Button2.PerformClick()
+                                   f.Button16.PerformClick()
+                                   Dim point = Cells(f.ListView3.Items(0)).Skip(1).Select(Function(cell) Math.Round(Val(cell), 3))
+                                   Assert.Equal({1000, 2050.5, 100.1}, point)
+                               End Using
+                           End Sub)
+    End Sub
+
+    <Fact>
     Sub CoordinatesAreSavedClearedAndReadBack()
         Using f = OpenForm(1)
             f.ListView3.Items.Add(New ListViewItem({"S", "1000", "2000", "100"}))

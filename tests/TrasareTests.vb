@@ -140,11 +140,30 @@ Public Class TrasareTests
     End Sub
 
     <Fact>
-    Sub BlankZenithTakesTheDistanceAsHorizontal()
+    Sub DecimalCommaCultureKeepsTheStationForStakeOut()
+        InCulture("ro-RO", Sub()
+                               Using f = OpenForm()
+                                   f.ListView1.Items.Add(New ListViewItem({"P1", "1000.5", "1000", "100"}))
+                                   f.ListView1.Items.Add(New ListViewItem({"P2", "900.5", "1000", "100"}))
+                                   f.ListView1.Items(0).Focused = True
+                                   f.Button9.PerformClick()
+                                   f.ListView1.Items(1).Focused = True
+                                   f.Button10.PerformClick()
+                                   Fill(f.TextBox24, "50.25", f.TextBox26, "100", f.TextBox27, "50.25", f.TextBox29, "100", f.TextBox6, "1050.5", f.TextBox7, "1000")
+                                   f.Button12.PerformClick()
+                                   f.Button8.PerformClick()
+                                   AssertNumber(100.1252, f.TextBox9.Text)
+                               End Using
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Sub BlankZenithTakesTheDistanceAsHorizontalAndBlankPointsWriteNoStation()
         Using f = OpenForm()
             Fill(f.TextBox24, "70", f.TextBox27, "80")
-            f.Button12.PerformClick()
+            Assert.True(AcceptModal(AddressOf f.Button12.PerformClick))
             Assert.Equal({"70", "80"}, {f.TextBox33.Text, f.TextBox34.Text})
+            Assert.Equal({"", ""}, {f.TextBox2.Text, f.TextBox3.Text})
         End Using
     End Sub
 
