@@ -2,14 +2,14 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim str As New ListViewItem
-        str.Text = TextBox1.Text
-        str.SubItems.Add(TextBox2.Text)
-        str.SubItems.Add(TextBox3.Text)
-        str.SubItems.Add(TextBox4.Text)
+        Dim item As New ListViewItem
+        item.Text = TextBox1.Text
+        item.SubItems.Add(TextBox2.Text)
+        item.SubItems.Add(TextBox3.Text)
+        item.SubItems.Add(TextBox4.Text)
         ' The column order of name, E, N and height matches the save and load format.
-        ListView1.Items.Add(str)
-        str = Nothing
+        ListView1.Items.Add(item)
+        item = Nothing
 
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class Form1
             Dim TB As New TextBox
             TB.Text = allines
             Dim delimArr As String()
-            Dim items As ListViewItem
+            Dim item As ListViewItem
             ' The TextBox is used only to split the text into lines. Loaded points are appended to
             ' the existing list.
             For Each line As String In TB.Lines
@@ -257,12 +257,12 @@ Partial Public Class Form1
                 ' load while keeping the rows already added.
                 Dim item3 As String = delimArr(3)
 
-                items = New ListViewItem(item0)
-                items.SubItems.Add(item1)
-                items.SubItems.Add(item2)
-                items.SubItems.Add(item3)
+                item = New ListViewItem(item0)
+                item.SubItems.Add(item1)
+                item.SubItems.Add(item2)
+                item.SubItems.Add(item3)
 
-                list.Items.AddRange(New ListViewItem() {items})
+                list.Items.AddRange(New ListViewItem() {item})
             Next
 
         Catch ex As Exception
@@ -288,7 +288,7 @@ Partial Public Class Form1
             ' field still splits it.
             TB.Text = Replace(TB.Text, Chr(34), "")
             Dim delimArr As String()
-            Dim items As ListViewItem
+            Dim item As ListViewItem
 
             For Each line As String In TB.Lines
                 delimArr = line.Split(New Char() {","c})
@@ -302,15 +302,15 @@ Partial Public Class Form1
                 ' button reads as indices 1 to 6.
                 Dim item6 As String = delimArr(6)
 
-                items = New ListViewItem(item0)
-                items.SubItems.Add(item1)
-                items.SubItems.Add(item2)
-                items.SubItems.Add(item3)
-                items.SubItems.Add(item4)
-                items.SubItems.Add(item5)
-                items.SubItems.Add(item6)
+                item = New ListViewItem(item0)
+                item.SubItems.Add(item1)
+                item.SubItems.Add(item2)
+                item.SubItems.Add(item3)
+                item.SubItems.Add(item4)
+                item.SubItems.Add(item5)
+                item.SubItems.Add(item6)
 
-                ListView2.Items.AddRange(New ListViewItem() {items})
+                ListView2.Items.AddRange(New ListViewItem() {item})
             Next
 
         Catch ex As Exception
@@ -373,14 +373,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim str As New ListViewItem
+        Dim item As New ListViewItem
         ' The first column is left empty and the third is fixed to 1, matching the seven-column
         ' layout of loaded rows. Azimuth, zenith, distance and target height go to columns 3 to 6.
-        str.SubItems.Add(TextBox36.Text) : str.SubItems.Add((1))
-        str.SubItems.Add(TextBox37.Text) : str.SubItems.Add(TextBox38.Text)
-        str.SubItems.Add(TextBox39.Text) : str.SubItems.Add(TextBox40.Text)
-        ListView2.Items.Add(str)
-        str = Nothing
+        item.SubItems.Add(TextBox36.Text) : item.SubItems.Add((1))
+        item.SubItems.Add(TextBox37.Text) : item.SubItems.Add(TextBox38.Text)
+        item.SubItems.Add(TextBox39.Text) : item.SubItems.Add(TextBox40.Text)
+        ListView2.Items.Add(item)
+        item = Nothing
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -465,14 +465,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Dim str As ListViewItem
+        Dim item As ListViewItem
         Try
             For Each row As ListViewItem In ListView2.Items
-                str = New ListViewItem(row.SubItems(10).Text)
-                str.SubItems.Add(row.SubItems(11).Text)
-                str.SubItems.Add(row.SubItems(12).Text)
-                str.SubItems.Add(row.SubItems(13).Text)
-                ListView3.Items.Add(str)
+                item = New ListViewItem(row.SubItems(10).Text)
+                item.SubItems.Add(row.SubItems(11).Text)
+                item.SubItems.Add(row.SubItems(12).Text)
+                item.SubItems.Add(row.SubItems(13).Text)
+                ListView3.Items.Add(item)
             Next
         Catch ex As Exception
         End Try
