@@ -7,7 +7,7 @@ Partial Public Class Form1
         item.SubItems.Add(TextBox2.Text)
         item.SubItems.Add(TextBox3.Text)
         item.SubItems.Add(TextBox4.Text)
-        ' The column order of name, E, N and height matches the save and load format.
+        ' The column order of name, N(X), E(Y) and height matches the save and load format.
         ListView1.Items.Add(item)
         item = Nothing
 
@@ -40,14 +40,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim dE, dN As Double
+        Dim dX, dY As Double
 
         ' Val reads up to the first non-numeric character, uses "." as the decimal point whatever
         ' the culture, and gives 0 for an empty box.
-        dE = Val(TextBox6.Text) - Val(TextBox2.Text)
-        dN = Val(TextBox7.Text) - Val(TextBox3.Text)
-        TextBox9.Text = Math.Sqrt(dE ^ 2 + dN ^ 2)
-        TextBox10.Text = Bearing(dE, dN)
+        dX = Val(TextBox6.Text) - Val(TextBox2.Text)
+        dY = Val(TextBox7.Text) - Val(TextBox3.Text)
+        TextBox9.Text = Math.Sqrt(dX ^ 2 + dY ^ 2)
+        TextBox10.Text = Bearing(dX, dY)
 
         ' A Single keeps only about seven significant digits of the height difference.
         Dim dZ As Single
@@ -55,19 +55,19 @@ Partial Public Class Form1
         TextBox11.Text = CStr(dZ)
     End Sub
 
-    Private Function Bearing(ByVal dE As Double, ByVal dN As Double) As Double
-        ' Atan(dN / dE) is the angle from the east axis, and each branch shifts it into its
-        ' quadrant so results run from 0 to 400 grads. For example, dE = -3 and dN = 3 give -50 +
-        ' 200 = 150. A zero difference falls into a branch too: dN / dE is then 0 or +-Infinity,
-        ' whose Atan is 0 or +-100 grads.
-        If dE >= 0 And dN >= 0 Then
-            Bearing = Math.Atan(dN / dE) / Math.PI * 200
-        ElseIf dE < 0 And dN >= 0 Then
-            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE < 0 And dN < 0 Then
-            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 200
-        ElseIf dE >= 0 And dN < 0 Then
-            Bearing = Math.Atan(dN / dE) / Math.PI * 200 + 400
+    Private Function Bearing(ByVal dX As Double, ByVal dY As Double) As Double
+        ' Atan(dY / dX) is the angle from the N(X) axis toward E(Y), and each branch shifts it
+        ' into its quadrant so results run from 0 to 400 grads. For example, dX = -3 and dY = 3
+        ' give -50 + 200 = 150. A zero difference falls into a branch too: dY / dX is then 0 or
+        ' +-Infinity, whose Atan is 0 or +-100 grads.
+        If dX >= 0 And dY >= 0 Then
+            Bearing = Math.Atan(dY / dX) / Math.PI * 200
+        ElseIf dX < 0 And dY >= 0 Then
+            Bearing = Math.Atan(dY / dX) / Math.PI * 200 + 200
+        ElseIf dX < 0 And dY < 0 Then
+            Bearing = Math.Atan(dY / dX) / Math.PI * 200 + 200
+        ElseIf dX >= 0 And dY < 0 Then
+            Bearing = Math.Atan(dY / dX) / Math.PI * 200 + 400
         End If
     End Function
 
@@ -110,7 +110,7 @@ Partial Public Class Form1
     Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim pL1, pL2, dL, pL, pS1N As Double
         Dim lpl1, lpl2, lpl As Double
-        Dim pN1pr, pE, pN As Double
+        Dim pN1pr, pX, pY As Double
         Try
             ' In VB an empty string compares equal to Nothing, so a blank zenith box takes the
             ' distance as already horizontal.
@@ -141,11 +141,11 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         Try
-            Dim dE, dN As Double
-            dE = Double.Parse(TextBox17.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
-            dN = Double.Parse(TextBox18.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
-            dL = Math.Sqrt(dE ^ 2 + dN ^ 2)
-            pS1N = Bearing(dE, dN)
+            Dim dX, dY As Double
+            dX = Double.Parse(TextBox17.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
+            dY = Double.Parse(TextBox18.Text, CultureInfo.InvariantCulture) - Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
+            dL = Math.Sqrt(dX ^ 2 + dY ^ 2)
+            pS1N = Bearing(dX, dY)
 
             ' The law of cosines on the triangle of the two known points and the new point gives
             ' the angle at the first point, in grads. If the three lengths cannot form a triangle,
@@ -153,16 +153,16 @@ Partial Public Class Form1
             lpl1 = Math.Acos((dL ^ 2 + pL1 ^ 2 - pL2 ^ 2) / (2 * dL * pL1)) / Math.PI * 200
             lpl2 = Math.Acos((dL ^ 2 + pL2 ^ 2 - pL1 ^ 2) / (2 * dL * pL2)) / Math.PI * 200
 
-            ' Adding this angle to the baseline bearing puts the new point on the counterclockwise
-            ' side of the line from the first to the second known point.
+            ' Adding this angle to the baseline bearing puts the new point on the clockwise side
+            ' (the right, with N(X) up) of the line from the first to the second known point.
             lpl = pS1N + lpl1
-            ' Cos gives the east offset and sin the north offset, because bearings here are
-            ' measured from the east axis, as in the quadrant tests above.
-            pE = Math.Cos(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
-            pN = Math.Sin(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
+            ' Cos gives the N(X) offset and sin the E(Y) offset, because bearings here are
+            ' measured from the N(X) axis, as in Bearing.
+            pX = Math.Cos(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox13.Text, CultureInfo.InvariantCulture)
+            pY = Math.Sin(lpl * Math.PI / 200) * pL1 + Double.Parse(TextBox14.Text, CultureInfo.InvariantCulture)
             ' Written with "." as Val reads them back, whatever the culture.
-            TextBox2.Text = pE.ToString(CultureInfo.InvariantCulture)
-            TextBox3.Text = pN.ToString(CultureInfo.InvariantCulture)
+            TextBox2.Text = pX.ToString(CultureInfo.InvariantCulture)
+            TextBox3.Text = pY.ToString(CultureInfo.InvariantCulture)
         Catch ex As Exception
             MsgBox(("Error" & vbCrLf & ex.Message), MsgBoxStyle.Exclamation, "Error ")
         End Try
@@ -449,13 +449,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        Dim dE, dN, orientare, modul As Double
+        Dim dX, dY, orientare, modul As Double
 
         ' The bearing from the station to the orientation point, as the stake-out button takes
         ' it: the N(X) difference is the cosine side.
-        dE = Val(TextBox56.Text) - Val(TextBox42.Text)
-        dN = Val(TextBox57.Text) - Val(TextBox43.Text)
-        orientare = Bearing(dE, dN)
+        dX = Val(TextBox56.Text) - Val(TextBox42.Text)
+        dY = Val(TextBox57.Text) - Val(TextBox43.Text)
+        orientare = Bearing(dX, dY)
         TextBox45.Text = orientare
 
         ' Button2 subtracts this value from every Hz reading to get the target's bearing.
